@@ -23,7 +23,7 @@ Module Entorno
     End Sub
 
     Public Function NuevaCarpeta() As String
-        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "UpdaterEnvioUnico.Tests", Path.GetRandomFileName())).FullName
     End Function
 
     Public Sub Escribir(ByVal fichero As String, ByVal texto As String, ByVal fecha As Date)
