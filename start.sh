@@ -7,18 +7,17 @@
 # the window with Reparar and Abrir Propuestas.
 set -eu
 raiz=$(cd "$(dirname "$0")" && pwd)
+# The rest runs inside con-servidor.sh, once it has built the solution, applied the schema and
+# started the server.
+if [ -z "${CON_SERVIDOR:-}" ]; then CON_SERVIDOR=1 exec bash "$raiz/stubs/con-servidor.sh" bash "$raiz/start.sh" "$@"; fi
 servidor=/tmp/ServidorPropuestas
 programa=$raiz/stubs/Propuestas/bin/Debug/net48/Propuestas.exe
-dotnet build "$raiz/UpdaterEnvioUnico.slnx" -v q -nologo
-mkdir -p "$servidor"
 cp "$raiz/src/configP.txt" "$servidor/configP.txt"
 if [ ! -e "$servidor/Propuestas.zip" ] || [ "$programa" -nt "$servidor/Propuestas.zip" ]; then
-  chmod +x "$programa"
   bsdtar -a -cf "$servidor/Propuestas.zip" -C "$(dirname "$programa")" Propuestas.exe
 fi
-sqlite3 "$servidor/propuestas.db" < "$raiz/src/schema.sql"
 sqlite3 "$servidor/propuestas.db" "delete from version; insert into version values ($(date -r "$servidor/Propuestas.zip" +%Y%m%d%H%M));"
 cd "$raiz/src/bin/Debug/net48"
 cp "$raiz/src/configP.txt" configP.txt
 if [ $# -gt 0 ]; then sed -i "/^configP.txt$/{n;s/.*/$1/}" configP.txt; fi
-exec bash "$raiz/stubs/con-servidor.sh" mono UpdaterEnvioUnico.exe
+mono UpdaterEnvioUnico.exe
