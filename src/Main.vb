@@ -223,7 +223,9 @@ Public Class Main
 
         barProgreso.Value = 100
 
-        If accion = 1 Then
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Error: " + e.Error.Message)
+        ElseIf accion = 1 Then
             MessageBox.Show("Restauración completada")
         Else
             MessageBox.Show("Actualización completada")

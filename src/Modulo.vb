@@ -125,6 +125,7 @@ Module Modulo
         descargarurl(origen, destino)
     End Sub
     Public Sub Actualizar(ByVal origen As String, ByVal destino As String)
+        Dim existefichero As Boolean = False
 
         Try
             If Not IO.Directory.Exists("backup") Then
@@ -134,24 +135,34 @@ Module Modulo
             If IO.File.Exists(destino) Then
                 FileCopy(destino, "backup\" + eliminarruta(destino))
                 Kill(destino)
+                existefichero = True
             End If
             FileCopy(origen, destino)
         Catch ex As Exception
-
+            If existefichero Then
+                FileCopy("backup\" + eliminarruta(destino), destino)
+            End If
+            Throw
         End Try
     End Sub
     Public Sub Restaurar(ByVal origen As String, ByVal destino As String)
+        Dim existefichero As Boolean = False
 
         Try
 
             If IO.File.Exists(destino) Then
-
+                My.Computer.FileSystem.CopyFile(destino, destino + "_copia", True)
                 Kill(destino)
+                existefichero = True
             End If
             FileCopy(origen, destino)
         Catch ex As Exception
-
+            If existefichero Then
+                My.Computer.FileSystem.CopyFile(destino + "_copia", destino, True)
+            End If
+            Throw
         End Try
+        If existefichero Then Kill(destino + "_copia")
     End Sub
     Public Function eliminarruta(ByVal s As String) As String
         Do While InStr(s, "\") > 0

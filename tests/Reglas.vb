@@ -27,4 +27,21 @@ Public Class Reglas
         descargarurl("http://127.0.0.1:8765/no-existe.txt", "configP.txt")
         Assert.Equal("local", File.ReadAllText("configP.txt"))
     End Sub
+
+    <Fact>
+    Public Sub Copia_QueFallaTrasBorrar_DejaElFicheroAnteriorYFalla()
+        Directory.SetCurrentDirectory(NuevaCarpeta())
+        Escribir("temp\Datos.txt", "nuevo", #12/1/2026#)
+        Escribir("Datos.txt", "anterior", #11/1/2026#)
+        Using bloqueo As New FileStream("temp\Datos.txt", FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Assert.ThrowsAny(Of IOException)(Sub() Actualizar("temp\Datos.txt", "Datos.txt"))
+        End Using
+        Assert.Equal("anterior", File.ReadAllText("Datos.txt"))
+
+        Escribir("backup\Datos.txt", "copia", #10/1/2026#)
+        Using bloqueo As New FileStream("backup\Datos.txt", FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Assert.ThrowsAny(Of IOException)(Sub() Restaurar("backup\Datos.txt", "Datos.txt"))
+        End Using
+        Assert.Equal("anterior", File.ReadAllText("Datos.txt"))
+    End Sub
 End Class
