@@ -11,7 +11,9 @@ Public Class Main
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             leerconfig()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            End
         End Try
 
         'obtengo fichero de configuracion central
@@ -213,9 +215,9 @@ Public Class Main
 
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
 
-        While barProgreso.Value < barProgreso.Maximum - barProgreso.Maximum / contadorlista
+        If barProgreso.Value < barProgreso.Maximum - barProgreso.Maximum / contadorlista Then
             barProgreso.Value = CInt(barProgreso.Value + barProgreso.Maximum / contadorlista)
-        End While
+        End If
 
     End Sub
 

@@ -211,10 +211,11 @@ Module Modulo
     End Sub
 
     Public Sub ConsultaSimple(ByVal consulta As String)
+        Dim myconn As ADODB.Connection = Nothing
         Try
 
             Dim myComm As ADODB.Command
-            Dim myconn As ADODB.Connection = New ADODB.ConnectionClass
+            myconn = New ADODB.ConnectionClass
             Dim strConexion As String = "Provider=OraOLEDB.Oracle.1;Password=" + DesEncripta(pass) + ";Persist Security Info=True;User ID=" + usuario + ";Data Source=" + basedatos
             With myconn
                 .ConnectionString = strConexion
@@ -230,6 +231,8 @@ Module Modulo
             myComm.Execute()
         Catch ex As Exception
 
+        Finally
+            If myconn IsNot Nothing AndAlso myconn.State = ADODB.ObjectStateEnum.adStateOpen Then myconn.Close()
         End Try
 
     End Sub

@@ -17,6 +17,11 @@ Public Enum CommandTypeEnum
     adCmdText = 1
 End Enum
 
+Public Enum ObjectStateEnum
+    adStateClosed = 0
+    adStateOpen = 1
+End Enum
+
 Public Class Connection
     Public Property ConnectionString As String
     Public Property Mode As ConnectModeEnum
@@ -30,6 +35,16 @@ Public Class Connection
         cadena.ConnectionString = Me.ConnectionString
         Conexion = New SqliteConnection("Data Source=" & CStr(cadena("Data Source")) & ";FailIfMissing=True")
         Conexion.Open()
+    End Sub
+
+    Public ReadOnly Property State As ObjectStateEnum
+        Get
+            Return If(Conexion IsNot Nothing AndAlso Conexion.State = System.Data.ConnectionState.Open, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
+        End Get
+    End Property
+
+    Public Sub Close()
+        Conexion.Close()
     End Sub
 End Class
 
