@@ -53,7 +53,7 @@ Public Class Main
         Return dato
     End Function
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Continuar.Click
+    Private Sub Continuar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Continuar.Click
         Ejecutar(ejecutable)
 
         Me.Close()
@@ -61,7 +61,7 @@ Public Class Main
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reparar.Click
+    Private Sub Reparar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reparar.Click
 
         Try
             Reparar.Enabled = False
