@@ -169,7 +169,7 @@ Public Class Main
         programa = "rar.exe x -y"
         programa = programa + " temp\" + comprimido
         programa = programa + " temp"
-        Dim lanzado As Integer = Shell(programa, AppWinStyle.Hide, True, 10000)
+        Shell(programa, AppWinStyle.Hide, True, 10000)
 
         For Contador = 0 To contadorlista - 1
             'recorro el listado de componentes a Actualizar

@@ -113,13 +113,12 @@ Module Modulo
             End If
 
 
-            valor = CStr(f.LastWriteTime.Year) & CStr(mes) & CStr(dia) & CStr(hora) & CStr(minuto)
+            valor = CStr(f.LastWriteTime.Year) & mes & dia & hora & minuto
         End If
         Return valor
     End Function
     Public Sub Ejecutar(ByVal programa As String)
-        Dim resultado As Integer
-        resultado = Shell(programa, AppWinStyle.MinimizedFocus, False)
+        Shell(programa, AppWinStyle.MinimizedFocus, False)
     End Sub
     Public Sub ObtenerFichero(ByVal origen As String, ByVal destino As String)
         descargarurl(origen, destino)
@@ -171,15 +170,10 @@ Module Modulo
         Return s
     End Function
     Public Function obtenermac() As String
-        Dim computer_properties As IPGlobalProperties = IPGlobalProperties.GetIPGlobalProperties()
         Dim ni As NetworkInterface() = NetworkInterface.GetAllNetworkInterfaces()
         Dim n As NetworkInterface
         Dim resultado As String = ""
         For Each n In ni
-
-            ' Display information for this interface.
-            Dim ipinfo As IPInterfaceProperties
-            ipinfo = n.GetIPProperties
             resultado = n.GetPhysicalAddress.ToString
             Exit For
         Next
@@ -199,9 +193,7 @@ Module Modulo
 
     End Function
     Public Function obtenerequipo() As String
-        Dim resultado As String = ""
-        resultado = SystemInformation.ComputerName
-        Return resultado
+        Return SystemInformation.ComputerName
     End Function
     Public Sub escribelog(ByVal evento As String)
 
