@@ -223,7 +223,7 @@ Public Class Main
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
-        barProgreso.Value = 100
+        barProgreso.Value = barProgreso.Maximum
 
         If e.Error IsNot Nothing Then
             MessageBox.Show("Error: " + e.Error.Message)
